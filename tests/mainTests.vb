@@ -1,0 +1,49 @@
+''' <summary>
+''' One test a job of the window, through the form and the application framework as the program joins them.
+''' Run under Xvfb.
+''' </summary>
+Public Class mainTests
+
+    <Fact>
+    Public Sub StartOpensMainThroughTheApplicationFramework()
+        Assert.Equal(GetType(AudioPart1VB.My.MyApplication), GetType(AudioPart1VB.main).Assembly.EntryPoint.DeclaringType)
+        Assert.IsType(Of AudioPart1VB.main)(New StartProbe().CreatedMainForm())
+    End Sub
+
+    <Fact>
+    Public Sub PlaySoundFromResourcesHandsTheResourceWaveToThePlayer()
+        Using form As New AudioPart1VB.main
+            form.Show()
+            form.playSoundResourcesButton.PerformClick()
+            WaitUntilLoaded(form.mediaSoundPlayer)
+            form.stopButton.PerformClick()
+            Assert.Equal(AudioPart1VB.My.Resources.tada.Length, form.mediaSoundPlayer.Stream.Length)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FileExitClosesTheForm()
+        Dim form As New AudioPart1VB.main
+        form.Show()
+        form.ExitToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    ''' <summary>Mono loads the sound on a pool thread once PlayLooping is called; Stop holds only after that.</summary>
+    Private Shared Sub WaitUntilLoaded(player As System.Media.SoundPlayer)
+        Dim deadline As Date = Date.Now.AddSeconds(10)
+        Do Until player.IsLoadCompleted OrElse Date.Now > deadline
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(player.IsLoadCompleted)
+    End Sub
+
+    Private Class StartProbe
+        Inherits AudioPart1VB.My.MyApplication
+
+        Public Function CreatedMainForm() As Form
+            OnCreateMainForm()
+            Return MainForm
+        End Function
+    End Class
+End Class
