@@ -16,6 +16,7 @@ Public Class main
 
     Private Sub playSoundPathButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles playSoundPathButton.Click
         Dim filePath As String = "C:\windows\media\tada.wav"
+        mediaSoundPlayer.Stream = Nothing
         mediaSoundPlayer.SoundLocation = filePath
         ' PlayLooping throws if the file is missing or is not a valid wave file.
         mediaSoundPlayer.PlayLooping()

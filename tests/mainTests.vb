@@ -1,6 +1,6 @@
 ''' <summary>
 ''' One test a job of the window, through the form and the application framework as the program joins them.
-''' Run under Xvfb.
+''' Run under Xvfb; the path test needs MONO_IOMAP=all, as the program's start does.
 ''' </summary>
 Public Class mainTests
 
@@ -19,6 +19,28 @@ Public Class mainTests
             form.stopButton.PerformClick()
             Assert.Equal(AudioPart1VB.My.Resources.tada.Length, form.mediaSoundPlayer.Stream.Length)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlaySoundFromPathAfterResourcesLoadsTheFile()
+        Dim folder As String = Environment.CurrentDirectory
+        ' The stand-in for Windows' media file lies below stubs/ at the project's root.
+        Environment.CurrentDirectory = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs")
+        Try
+            Using form As New AudioPart1VB.main
+                form.Show()
+                form.playSoundResourcesButton.PerformClick()
+                WaitUntilLoaded(form.mediaSoundPlayer)
+                form.stopButton.PerformClick()
+                form.playSoundPathButton.PerformClick()
+                WaitUntilLoaded(form.mediaSoundPlayer)
+                form.stopButton.PerformClick()
+                Assert.Null(form.mediaSoundPlayer.Stream)
+                Assert.Equal("C:\windows\media\tada.wav", form.mediaSoundPlayer.SoundLocation)
+            End Using
+        Finally
+            Environment.CurrentDirectory = folder
+        End Try
     End Sub
 
     <Fact>
