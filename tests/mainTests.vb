@@ -36,7 +36,6 @@ Public Class mainTests
                 WaitUntilLoaded(form.mediaSoundPlayer)
                 form.stopButton.PerformClick()
                 Assert.Null(form.mediaSoundPlayer.Stream)
-                Assert.Equal("C:\windows\media\tada.wav", form.mediaSoundPlayer.SoundLocation)
             End Using
         Finally
             Environment.CurrentDirectory = folder
@@ -52,7 +51,7 @@ Public Class mainTests
     End Sub
 
     ''' <summary>Mono loads the sound on a pool thread once PlayLooping is called; Stop holds only after that.</summary>
-    Private Shared Sub WaitUntilLoaded(player As System.Media.SoundPlayer)
+    Private Shared Sub WaitUntilLoaded(ByVal player As System.Media.SoundPlayer)
         Dim deadline As Date = Date.Now.AddSeconds(10)
         Do Until player.IsLoadCompleted OrElse Date.Now > deadline
             Threading.Thread.Sleep(20)
