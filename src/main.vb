@@ -18,8 +18,13 @@ Public Class main
         Dim filePath As String = "C:\windows\media\tada.wav"
         mediaSoundPlayer.Stream = Nothing
         mediaSoundPlayer.SoundLocation = filePath
-        ' PlayLooping throws if the file is missing or is not a valid wave file.
-        mediaSoundPlayer.PlayLooping()
+        ' Load reads the file here, so a missing file is told to the user and not thrown on the player's thread.
+        Try
+            mediaSoundPlayer.Load()
+            mediaSoundPlayer.PlayLooping()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub stopButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stopButton.Click

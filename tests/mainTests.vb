@@ -43,6 +43,30 @@ Public Class mainTests
     End Sub
 
     <Fact>
+    Public Sub PlaySoundFromPathWithTheFileMissingTellsTheUser()
+        Dim folder As String = Environment.CurrentDirectory
+        ' No C:\windows\media below the tests' own folder.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Dim told As Boolean = False
+        Try
+            Using form As New AudioPart1VB.main, closer As New Timer With {.Interval = 100}
+                AddHandler closer.Tick, Sub()
+                                            Dim shown As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                                            If shown IsNot form Then told = True : shown.Close()
+                                        End Sub
+                form.Show()
+                ' Takes up a quit that another test's Application.Exit left, which would end the message box at once.
+                Application.DoEvents()
+                closer.Start()
+                form.playSoundPathButton.PerformClick()
+            End Using
+        Finally
+            Environment.CurrentDirectory = folder
+        End Try
+        Assert.True(told)
+    End Sub
+
+    <Fact>
     Public Sub FileExitClosesTheForm()
         Dim form As New AudioPart1VB.main
         form.Show()
