@@ -1,5 +1,5 @@
 ''' <summary>
-''' One test a job of the window, through the form and the application framework as the program joins them.
+''' Tests of each of the window's jobs, run through the form and the application framework as the program joins them.
 ''' Run under Xvfb; the path test needs MONO_IOMAP=all, as the program's start does.
 ''' </summary>
 Public Class mainTests
